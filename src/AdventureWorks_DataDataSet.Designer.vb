@@ -633,7 +633,7 @@ Public Class AdventureWorks_DataDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddEmployeeRow(ByVal ContactID As Integer, ByVal parentDepartmentRowByFK_Employee_Department_DepartmentID As DepartmentRow, ByVal parentEmployeeRowByFK_Employee_Employee_ManagerID As EmployeeRow, ByVal Title As String, ByVal BaseRate As Decimal, ByVal CurrentFlag As Boolean) As EmployeeRow
             Dim rowEmployeeRow As EmployeeRow = CType(Me.NewRow,EmployeeRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, ContactID, parentDepartmentRowByFK_Employee_Department_DepartmentID(0), parentEmployeeRowByFK_Employee_Employee_ManagerID(0), Title, BaseRate, CurrentFlag}
+            Dim columnValuesArray() As Object = New Object() {Nothing, ContactID, parentDepartmentRowByFK_Employee_Department_DepartmentID(0), If(parentEmployeeRowByFK_Employee_Employee_ManagerID Is Nothing, Nothing, parentEmployeeRowByFK_Employee_Employee_ManagerID(0)), Title, BaseRate, CurrentFlag}
             rowEmployeeRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowEmployeeRow)
             Return rowEmployeeRow

@@ -75,8 +75,9 @@ Public Class DataSetTests
         Assert.True(chief.IsManagerIDNull())
         Assert.False(stocker.IsManagerIDNull())
         Assert.Throws(Of StrongTypingException)(Sub() chief.ManagerID.ToString())
+        Assert.True(ds.Employee.AddEmployeeRow(5, ds.Department(0), Nothing, "Vice President", 80D, True).IsManagerIDNull())
         ds.Employee.RemoveEmployeeRow(stocker)
-        Assert.Equal(3, ds.Employee.Count)
+        Assert.Equal(4, ds.Employee.Count)
     End Sub
 
     <Fact>
